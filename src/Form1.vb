@@ -44,7 +44,7 @@ Public Class Form1
         Dim Y As DataGridView = DataGridView2
         Dim i As Integer
 
-        If e.KeyChar = Chr(13) And (Me.TextBox1.Text <> "") Then    'User pressed <enter> in textbox TextBox1
+        If e.KeyChar = Chr(13) And (CInt(Val(Me.TextBox1.Text)) > 0) Then    'User pressed <enter> in textbox TextBox1 holding at least one conformer
 
             ' Val reads only the leading number and ignores the rest, so "5a" gives 5.
             NConf = Val(TextBox1.Text)
@@ -238,7 +238,7 @@ Public Class Form1
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         ' Each Enter updates the values that depend on this box and moves to the next one, ending
         ' at TextBox1.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(13) And IsNumeric(TextBox2.Text) Then
             Tmin = CDbl(TextBox2.Text) + Tc0
             Tmax = Tmin + (TNp - 1) * Tinc
             TextBox5.Text = (Tmax - Tc0)
@@ -248,7 +248,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(13) And IsNumeric(TextBox3.Text) Then
             Tinc = CDbl(TextBox3.Text)
             Tmax = Tmin + (TNp - 1) * Tinc
             TextBox5.Text = (Tmax - Tc0)
@@ -258,7 +258,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(13) And IsNumeric(TextBox4.Text) Then
             TNp = CInt(TextBox4.Text)
             Tmax = Tmin + (TNp - 1) * Tinc
             TextBox5.Text = (Tmax - Tc0)

@@ -41,6 +41,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub EnterInRangeBoxesRecomputesMaximum()
         Using f As Form1 = Open()
+            Enter(f.TextBox2, "")
+            Assert.Equal("50", f.TextBox5.Text)
             Enter(f.TextBox2, "-20")
             Assert.Equal("80", f.TextBox5.Text)
             Enter(f.TextBox3, "5")
@@ -53,6 +55,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub NumberOfConformersBuildsNumberedRowsAndChosenColumns()
         Using f As Form1 = Open()
+            Enter(f.TextBox1, "0")
             Enter(f.TextBox1, "")
             Assert.False(f.DataGridView1.Visible)
             Assert.Equal(0, f.DataGridView2.Rows.Count)
