@@ -236,7 +236,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
-        ' Each Enter updates the values that depend on this box and moves to the next one, ending
+        ' Each Enter on a number updates the values that depend on this box and moves to the next one, ending
         ' at TextBox1.
         If e.KeyChar = Chr(13) And IsNumeric(TextBox2.Text) Then
             Tmin = CDbl(TextBox2.Text) + Tc0
