@@ -2,7 +2,7 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Erasa a despeito de dispose substituir o form.
+    'O form substitui o dispose para limpar a lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
@@ -17,9 +17,9 @@ Partial Class Form1
     'Requerido pelo Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'NOTA: Os procedimentos a seguir so necessrios para o Windows Form Designer
+    'NOTA: Os procedimentos a seguir são necessários para o Windows Form Designer
     'Ele pode ser modificado usando o Windows Form Designer.  
-    'No o modifique utilizando o editor de cdigos.
+    'Não o modifique utilizando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim DataGridViewCellStyle15 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
