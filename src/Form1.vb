@@ -303,7 +303,7 @@ Public Class Form1
                 X.Columns(i).Width = X.Columns(2).Width
                 X.Columns(i).DefaultCellStyle = X.Columns(2).DefaultCellStyle
                 X.Columns(i).ReadOnly = True
-                X.Columns(i).DefaultHeaderCellType() = GetType(DataGridViewColumnHeaderCell)
+                X.Columns(i).DefaultHeaderCellType = GetType(DataGridViewColumnHeaderCell)
                 X.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
             Next i
         End If
