@@ -315,7 +315,7 @@ Public Class Form1
     End Sub
 
   
-    Private Sub DataGridView2_CellEndEdit1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellEndEdit
+    Private Sub DataGridView2_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellEndEdit
         'Copy the cell (datavalue) into the same position in DataGridView1
         Dim X As DataGridView = DataGridView1
         Dim Y As DataGridView = DataGridView2
